@@ -20,7 +20,7 @@ Public Class frmAge
             ' Cancel returns an empty string, which fails the Integer conversion. Non-numeric text
             ' ends here too.
             MsgBox("You cannot cancel when I am trying to compute stuff for you!!!", vbCritical, "User Glitch")              'catch the error of CANCELLING the operation
-            Dispose() 'terminate the program
+            Close() 'terminate the program
         End Try
     End Sub
 
@@ -41,7 +41,7 @@ Public Class frmAge
         ' 20.5, shown as 20.50.
         Dim average As Single = CSng(AgeSum / totalNumFriends) 'compute the average and set the data type of average to single
 
-        lblAverage.Text = FormatNumber(average, 2) 'display the average with two decimal places
+        If totalNumFriends > 0 Then lblAverage.Text = FormatNumber(average, 2) 'display the average with two decimal places; with no ages there is none
     End Sub
 
     Private Sub btnEnd_Click(sender As Object, e As EventArgs) Handles btnEnd.Click
